@@ -8,7 +8,7 @@ Imports System.Drawing
 Imports System.Windows.Forms
 
 Public Class PaletteCommands
-    Dim myPaletteSet As PaletteSet = Nothing
+    Shared myPaletteSet As PaletteSet = Nothing
     Dim myUserControl1 As UserControl1
     Dim myUserControl2 As UserControl2
 
@@ -18,8 +18,9 @@ Public Sub main()
         Try
 
 
-            ' Built only on the first run; later runs just show the existing palette set, so tabs
-            ' and the handler are never added twice.
+            ' Built only on the first run in any drawing (the field is shared by every drawing's
+            ' instance); later runs just show the existing palette set, so tabs and the handler
+            ' are never added twice.
             If myPaletteSet Is Nothing Then
 
                 myUserControl1 = New UserControl1

@@ -1,6 +1,6 @@
 Public Class PaletteCommandsTest
 
-    ''' <summary>The command `test`, run twice as the host runs it, shows one set whose tabs set its width.</summary>
+    ''' <summary>The command `test`, run again, also from a second drawing's instance, shows one set whose tabs set its width.</summary>
     <Fact>
     Public Sub TestCommandShowsOnePaletteSetWhoseTabsSetItsWidth()
         Dim commands As New ClassLibrary2.PaletteCommands
@@ -8,6 +8,7 @@ Public Class PaletteCommandsTest
         Dim paletteSet = Application.OpenForms.OfType(Of PaletteSet)().Single()
         paletteSet.Visible = False
         commands.main()
+        Call New ClassLibrary2.PaletteCommands().main()
 
         Assert.Same(paletteSet, Application.OpenForms.OfType(Of PaletteSet)().Single())
         Assert.True(paletteSet.Visible)
